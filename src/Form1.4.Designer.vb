@@ -1,6 +1,22 @@
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
 #Region "Windows フォーム デザイナで生成されたコード "
+	Public Sub New()
+		MyBase.New()
+		'この呼び出しは、Windows フォーム デザイナで必要です。
+		InitializeComponent()
+	End Sub
+	'Form は、コンポーネント一覧に後処理を実行するために dispose をオーバーライドします。
+	Protected Overloads Overrides Sub Dispose(ByVal Disposing As Boolean)
+		If Disposing Then
+			If Not components Is Nothing Then
+				components.Dispose()
+			End If
+		End If
+		MyBase.Dispose(Disposing)
+	End Sub
+	'Windows フォーム デザイナで必要です。
+	Private components As System.ComponentModel.IContainer
 	
 	'メモ: 以下のプロシージャは Windows フォーム デザイナで必要です。
 	'Windows フォーム デザイナを使用して変更できます。  

@@ -134,7 +134,7 @@ Partial Friend Class Form1
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
     End Sub
 
-    Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+    Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command19.Click
 
         Dim f_name, file_name As String
 
@@ -437,7 +437,7 @@ Partial Friend Class Form1
         If Val(Text4.Text) = 2 And Val(Text18.Text) > 1 Then Text18.Text = "1"
 
 
-        ' COAT-0 is the working set written on every run. The numbered slots COAT-1 to COAT-8 are
+        ' COAT-0 is the working set written on every run. The numbered slots COAT-1 to COAT-9 are
         ' only written by their own save buttons.
         f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3"
 
@@ -504,5 +504,77 @@ Partial Friend Class Form1
 
     End Sub
 
+    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3")
+        color_change(System.Drawing.ColorTranslator.ToOle(Me.BackColor), System.Drawing.ColorTranslator.ToOle(Me.BackColor))
+    End Sub
+    ''' <summary>
+    ''' Shows a .CT3 file in the form as the Load buttons do, and its name in Label100.
+    ''' </summary>
+    Private Sub load_file(ByVal f_name As String)
+        ' A missing or unreadable file leaves get_data's zeros, so hyouji_moji shows the defaults.
+        On Error Resume Next
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+        Dim file_name As String
 
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-6.CT3")
+    End Sub
+
+    Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-7.CT3")
+    End Sub
+
+    Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-8.CT3")
+    End Sub
+
+    Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-9.CT3")
+    End Sub
+
+    Private Sub CoatRead_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatRead.Click
+        OpenFileDialog1.Filter = "COAT ファイル (*.CT3)|*.CT3"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then load_file(OpenFileDialog1.FileName)
+    End Sub
+
+    Private Sub CoatWrite_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatWrite.Click
+        Dim f_name, file_name As String
+
+        SaveFileDialog1.Filter = "COAT ファイル (*.CT3)|*.CT3"
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        f_name = SaveFileDialog1.FileName
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub CoatEnd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatEnd.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CoatWay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatWay.Click
+        MsgBox("構 造・環 境 : 層数、波長、各層の屈折率(実部)と屈折率(虚部)または吸収係数、繰返部分を入力します。" & vbCrLf & _
+               "層 厚[μｍ] : 2 から 層数-1 までの層の厚さを入力します。" & vbCrLf & _
+               "グラフ表示の定数 : 縦軸の最大値・最小値、断面の深さ、X=D 時の値、点の密度、点か線かを設定します。" & vbCrLf & _
+               "Load1～Load9 で COAT-1～COAT-9 を読み込み、Save1～Save9 で保存します。" & vbCrLf & _
+               "計算実行 で反射率・透過率と、深さに対する光の強さのグラフを表示します。", , "使用法")
+    End Sub
+
+    Private Sub CoatVer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatVer.Click
+        MsgBox(Me.Text & "  Version " & My.Application.Info.Version.ToString(), , "バージョン情報")
+    End Sub
 End Class

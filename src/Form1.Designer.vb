@@ -1,6 +1,84 @@
 Partial Friend Class Form1
 	Inherits System.Windows.Forms.Form
 #Region "Windows Form Designer generated code "
+	Public ToolTip1 As System.Windows.Forms.ToolTip
+	Public WithEvents Text7 As System.Windows.Forms.TextBox
+	Public WithEvents Label25 As System.Windows.Forms.Label
+	Public WithEvents Label4 As System.Windows.Forms.Label
+	Public WithEvents Label26 As System.Windows.Forms.Label
+	Public WithEvents Label24 As System.Windows.Forms.Label
+	Public WithEvents Label21 As System.Windows.Forms.Label
+	Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
+	Public WithEvents CoatFile As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents CoatRead As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents CoatWrite As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents CoatSp2 As System.Windows.Forms.ToolStripSeparator
+	Public WithEvents CoatEnd As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents CoatHelp As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents CoatWay As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents CoatSp As System.Windows.Forms.ToolStripSeparator
+	Public WithEvents CoatVer As System.Windows.Forms.ToolStripMenuItem
+	Public WithEvents Command19 As System.Windows.Forms.Button
+	Public WithEvents _Text43_0 As System.Windows.Forms.TextBox
+	Public WithEvents Text10 As System.Windows.Forms.TextBox
+	Public WithEvents Text16 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_39 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_38 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_37 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_36 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_35 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_34 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_33 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_32 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_31 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_30 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_29 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_28 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_27 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_26 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_25 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_24 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_23 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_22 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_21 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_20 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_19 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_18 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_17 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_16 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_15 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_14 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_13 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_12 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_11 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_10 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_9 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_8 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_7 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_6 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_5 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_4 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_3 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_2 As System.Windows.Forms.TextBox
+	Public WithEvents _Text43_1 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_39 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_38 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_37 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_36 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_35 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_34 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_33 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_32 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_31 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_30 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_29 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_28 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_27 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_26 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_25 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_24 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_23 As System.Windows.Forms.TextBox
+	Public WithEvents _Text42_22 As System.Windows.Forms.TextBox
 	Public WithEvents _Text42_21 As System.Windows.Forms.TextBox
 	Public WithEvents _Text42_20 As System.Windows.Forms.TextBox
 	Public WithEvents _Text42_19 As System.Windows.Forms.TextBox

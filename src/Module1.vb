@@ -6,6 +6,16 @@ Module Module1
     Public stopflag As Boolean
     Public endflag As Boolean
 
+    Public mainApplicationContext As ApplicationContext
+
+    ''' <summary>
+    ''' The start: runs Form1's default instance as the main form.
+    ''' </summary>
+    Sub Main()
+        mainApplicationContext = New ApplicationContext(My.Forms.Form1)
+        Application.Run(mainApplicationContext)
+    End Sub
+
     Public Const SW_SHOWNORMAL As Short = 1
 
     Declare Function ShellExecute Lib "shell32.dll" _
@@ -80,7 +90,8 @@ Module Module1
         Next
         Comment = a(1)
         L1 = Int(Val(a(3)) + 0.5)
-        If L1 < 0 Or L1 > 3 Then L1 = 1
+        ' A negative L1 is the absorption-coefficient mode, so its sign is kept.
+        If L1 < -3 Or L1 > 3 Then L1 = 1
         N0 = CShort(Val(a(4)))
         If N0 < 2 Or N0 > 40 Then N0 = 2
         WLH = Val(a(5))
@@ -115,7 +126,7 @@ Module Module1
             Input(1, a(i))
         Next
         For i = 1 To 40
-            ' L1=0 stores the second block as ALFH, otherwise as the second NH column.
+            ' L1<=0 (absorption coefficients) stores the third block as ALFH, otherwise as the second NH column.
             If L1 > 0 Then
                 NH(i, 1) = Val(a(i))
             Else
