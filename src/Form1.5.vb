@@ -508,6 +508,7 @@ Partial Friend Class Form1
         load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3")
         color_change(System.Drawing.ColorTranslator.ToOle(Me.BackColor), System.Drawing.ColorTranslator.ToOle(Me.BackColor))
     End Sub
+
     ''' <summary>
     ''' Shows a .CT3 file in the form as the Load buttons do, and its name in Label100.
     ''' </summary>
