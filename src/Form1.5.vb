@@ -377,6 +377,17 @@ Partial Friend Class Form1
             Text31.Text = Str(System.Math.Abs(x))
         End If
     End Sub
+
+    Private Sub Text30_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text30.TextChanged
+        ' While the depth is fixed, the μm shown in Text30 are what put_data saves, in metres, as
+        ' Text10. What hyouji_moji and Command25 show there gives Text10's own value back.
+        If Val(Text10.Text) >= 0 Then Text10.Text = Str(Val(Text30.Text) / 1000000)
+    End Sub
+
+    Private Sub Text31_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text31.TextChanged
+        ' Same for X=D, unscaled.
+        If Val(Text11.Text) >= 0 Then Text11.Text = Str(Val(Text31.Text))
+    End Sub
     Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command29.Click
         Dim L1 As Short
         ' Toggles points and lines. A value of 0 stays 0 and is treated as lines.

@@ -90,6 +90,29 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Sub TypedDepthAndXdAreSaved()
+        Using f = Shown()
+            f.Text10.Text = "1E-06"
+            f.Text11.Text = ".1"
+            f.Text30.Text = "0.4"
+            f.Text31.Text = "0.5"
+            f.Command11.PerformClick()
+            f.Text30.Text = "9"
+            f.Text31.Text = "9"
+            f.Command1.PerformClick()
+            Assert.Equal(0.4, Val(f.Text30.Text))
+            Assert.Equal(0.5, Val(f.Text31.Text))
+            ' What is typed into an automatic box is not saved.
+            f.Command26.PerformClick()
+            f.Text31.Text = "7"
+            f.Command11.PerformClick()
+            f.Command1.PerformClick()
+            Assert.Equal("(自動) ", f.Text31.Text)
+            Assert.Equal(0.4, Val(f.Text30.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Sub ToggleButtonsFlipModeAndLabel()
         Using f = Shown()
             Dim cases = {
