@@ -12,13 +12,9 @@ Partial Friend Class Form1
     Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
         ' With Resume Next, a missing or unreadable file does not stop the handler. hyouji_moji
         ' then receives whatever get_data left, which is zero by default, so the defaults apply.
+        ' The error is shown once the file is closed.
         On Error Resume Next
         Err.Clear()
-        If Err.Number <> 0 Then
-            Dim E0 As String
-            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(E0, , "エラー")
-        End If
         Dim Comment As String
         Comment = ""
         Dim NH(40, 1), ALF(40), DH(40) As Double
@@ -37,6 +33,11 @@ Partial Friend Class Form1
         get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
         file_name = System.IO.Path.GetFileName(f_name)
         ' Strips the four-character ".CT3" extension, so "COAT-1.CT3" shows as "COAT-1".
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
@@ -258,8 +259,8 @@ Partial Friend Class Form1
         For i = 0 To 40
             aaa(i) = ""
         Next i
-        ' Output mode creates or truncates the file. The Education folder must already exist, or
-        ' FileOpen raises an exception, and this method has no handler for it.
+        ' Output mode creates or truncates the file, in its folder (Education) made if missing.
+        My.Computer.FileSystem.CreateDirectory(System.IO.Path.GetDirectoryName(file))
         FileOpen(1, file, OpenMode.Output)
         aaa(1) = Text1.Text
         aaa(3) = Text3.Text
@@ -308,11 +309,6 @@ Partial Friend Class Form1
     Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
         On Error Resume Next
         Err.Clear()
-        If Err.Number <> 0 Then
-            Dim E0 As Object
-            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(E0, , "エラー")
-        End If
         Dim Comment As String
         Comment = ""
         Dim NH(40, 1), ALF(40), DH(40) As Double
@@ -329,6 +325,11 @@ Partial Friend Class Form1
         get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As Object
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
         file_name = System.IO.Path.GetFileName(f_name)
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
 
@@ -403,11 +404,6 @@ Partial Friend Class Form1
     Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
         On Error Resume Next
         Err.Clear()
-        If Err.Number <> 0 Then
-            Dim E0 As String
-            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(E0, , "エラー")
-        End If
         Dim Comment As String
         Comment = ""
         Dim NH(40, 1), ALF(40), DH(40) As Double
@@ -424,6 +420,11 @@ Partial Friend Class Form1
         get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
         file_name = System.IO.Path.GetFileName(f_name)
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
 
@@ -461,11 +462,6 @@ Partial Friend Class Form1
     Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
         On Error Resume Next
         Err.Clear()
-        If Err.Number <> 0 Then
-            Dim E0 As String
-            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(E0, , "エラー")
-        End If
         Dim Comment As String
         Comment = ""
         Dim NH(40, 1), ALF(40), DH(40) As Double
@@ -482,6 +478,11 @@ Partial Friend Class Form1
         get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
         file_name = System.IO.Path.GetFileName(f_name)
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
 
@@ -489,11 +490,6 @@ Partial Friend Class Form1
     Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
         On Error Resume Next
         Err.Clear()
-        If Err.Number <> 0 Then
-            Dim E0 As String
-            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
-            MsgBox(E0, , "エラー")
-        End If
         Dim Comment As String
         Comment = ""
         Dim NH(40, 1), ALF(40), DH(40) As Double
@@ -510,21 +506,27 @@ Partial Friend Class Form1
         get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
         file_name = System.IO.Path.GetFileName(f_name)
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
 
     End Sub
 
     Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
-        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3")
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3", True)
         color_change(System.Drawing.ColorTranslator.ToOle(Me.BackColor), System.Drawing.ColorTranslator.ToOle(Me.BackColor))
     End Sub
 
     ''' <summary>
     ''' Shows a .CT3 file in the form as the Load buttons do, and its name in Label100.
     ''' </summary>
-    Private Sub load_file(ByVal f_name As String)
+    Private Sub load_file(ByVal f_name As String, Optional ByVal quiet As Boolean = False)
         ' A missing or unreadable file leaves get_data's zeros, so hyouji_moji shows the defaults.
+        ' The error is then shown as the Load1 to Load5 buttons show it, unless quiet (the start).
         On Error Resume Next
         Dim Comment As String
         Comment = ""
@@ -538,6 +540,7 @@ Partial Friend Class Form1
         get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
+        If Err.Number <> 0 And Not quiet Then MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
         file_name = System.IO.Path.GetFileName(f_name)
         Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
     End Sub

@@ -112,8 +112,8 @@ Module Module1
         iN2 = CShort(Val(a(17)))
         If iN2 < 1 Then
             iN2 = 2
-            If iN2 > N0 Then iN2 = N0
         End If
+        If iN2 > N0 Then iN2 = N0
         iN3 = CShort(Val(a(18)))
         If iN3 < 1 Or iN3 > (400 - N0) / (iN2 - iN1 + 1) + 1 Then iN3 = 1
         For i = 1 To 40

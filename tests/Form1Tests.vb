@@ -42,6 +42,8 @@ Public Class Form1Tests
     <Fact>
     Sub SaveThenLoadBringsEveryFieldBack()
         Using f = Shown()
+            ' Save1 makes the Education folder when it is missing.
+            Directory.Delete(Edu(), True)
             Dim boxes = {f.Text3, f.Text4, f.Text5, f.Text7, f.Text8, f.Text10, f.Text11, f.Text14, f.Text15, f.Text16, f.Text17, f.Text18}.ToList()
             For i As Short = 0 To 39
                 boxes.Add(f.Text41(i))
