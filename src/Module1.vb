@@ -27,11 +27,11 @@ Module Module1
     ''' Real part of exp(X1+iY1).
     ''' </summary>
     Function FNEXPX(ByRef X1 As Double, ByRef Y1 As Double)
-        FNEXPX = CDbl(Math.Exp(X1)) * Math.Cos(Y1)
+        FNEXPX = Math.Exp(X1) * Math.Cos(Y1)
     End Function
 
     Function FNEXPY(ByRef X1 As Double, ByRef Y1 As Double) As Double
-        FNEXPY = CDbl(Math.Exp(X1)) * Math.Sin(Y1)
+        FNEXPY = Math.Exp(X1) * Math.Sin(Y1)
     End Function
 
     ''' <summary>
@@ -60,11 +60,11 @@ Module Module1
         End If
         If Y1 = 0 Then
             ' Real axis: 0 when X1>0, -pi when X1<0.
-            FNSHITA = (-1.570796326794895) * (1 - Math.Sign(X1))
+            FNSHITA = (-Pai / 2) * (1 - Math.Sign(X1))
             Exit Function
         End If
         ' For X1<0 this adds pi*Sign(Y1), moving atan into the correct half-plane.
-        FNSHITA = Math.Atan(Y1 / X1) + CDbl(1.570796326794895) * Math.Sign(Y1) * (1 - Math.Sign(X1))
+        FNSHITA = Math.Atan(Y1 / X1) + Pai / 2 * Math.Sign(Y1) * (1 - Math.Sign(X1))
     End Function
 
     ''' <summary>
