@@ -163,7 +163,6 @@ Partial Friend Class Form1
         Text43(0).ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
         Text43(39).BackColor = System.Drawing.ColorTranslator.FromOle(a1)
         Text43(39).ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
-        Dim c As System.Drawing.Color
     End Sub
     ''' <summary>
     ''' Zero in any argument means "not set" and is replaced by a default. Because the arguments are
@@ -326,7 +325,7 @@ Partial Friend Class Form1
         hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
         FileClose(1)
         If Err.Number <> 0 Then
-            Dim E0 As Object
+            Dim E0 As String
             E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
             MsgBox(E0, , "エラー")
         End If
