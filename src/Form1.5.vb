@@ -389,12 +389,12 @@ Partial Friend Class Form1
         If Val(Text11.Text) >= 0 Then Text11.Text = Str(Val(Text31.Text))
     End Sub
     Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command29.Click
-        Dim L1 As Short
+        Dim L2 As Short
         ' Toggles points and lines. A value of 0 stays 0 and is treated as lines.
-        L1 = Val(Text15.Text)
-        L1 = L1 * -1
-        Text15.Text = Str(L1)
-        If L1 > 0 Then
+        L2 = Val(Text15.Text)
+        L2 = L2 * -1
+        Text15.Text = Str(L2)
+        If L2 > 0 Then
             Label35.Text = "点で表示"
         Else
             Label35.Text = "線で結ぶ"
