@@ -253,55 +253,55 @@ Partial Friend Class Form1
     ''' </summary>
     Sub put_data(ByRef file As String)
         Dim i As Short
-        Dim aaa(40) As String
+        Dim fields(40) As String
 
         For i = 0 To 40
-            aaa(i) = ""
+            fields(i) = ""
         Next i
         ' Output mode creates or truncates the file, in its folder (Education) made if missing.
         My.Computer.FileSystem.CreateDirectory(System.IO.Path.GetDirectoryName(file))
         FileOpen(1, file, OpenMode.Output)
-        aaa(1) = Text1.Text
-        aaa(3) = Text3.Text
-        aaa(4) = Text4.Text
-        aaa(5) = Text5.Text
-        aaa(7) = Text7.Text
-        aaa(8) = Text8.Text
-        aaa(10) = Text10.Text
-        aaa(11) = Text11.Text
-        aaa(14) = Text14.Text
-        aaa(15) = Text15.Text
-        aaa(16) = Text16.Text
-        aaa(17) = Text17.Text
-        aaa(18) = Text18.Text
+        fields(1) = Text1.Text
+        fields(3) = Text3.Text
+        fields(4) = Text4.Text
+        fields(5) = Text5.Text
+        fields(7) = Text7.Text
+        fields(8) = Text8.Text
+        fields(10) = Text10.Text
+        fields(11) = Text11.Text
+        fields(14) = Text14.Text
+        fields(15) = Text15.Text
+        fields(16) = Text16.Text
+        fields(17) = Text17.Text
+        fields(18) = Text18.Text
         ' Each record is one line of 40 quoted, comma-separated fields. Unused slots are written
         ' as empty fields so every value keeps a fixed position. The header slots follow the
         ' control numbers: 1 comment, 3 L1, 4 N0, 5 WLH, 7 FY1, 8 FY0, 10 Xmax, 11 FX0, 14 iDV, 15
         ' L2, 16-18 iN1-iN3.
-        WriteLine(1, aaa(1), aaa(2), aaa(3), aaa(4), aaa(5), aaa(6), aaa(7), aaa(8), aaa(9), aaa(10), aaa(11), aaa(12), aaa(13), aaa(14), aaa(15), aaa(16), _
-                              aaa(17), aaa(18), aaa(19), aaa(20), aaa(21), aaa(22), aaa(23), aaa(24), aaa(25), aaa(26), aaa(27), aaa(28), aaa(29), aaa(30), aaa(31), aaa(32), _
-                              aaa(33), aaa(34), aaa(35), aaa(36), aaa(37), aaa(38), aaa(39), aaa(40))
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
 
         For i = 1 To 40
-            aaa(i) = Text41(i - 1).Text
+            fields(i) = Text41(i - 1).Text
         Next i
-        WriteLine(1, aaa(1), aaa(2), aaa(3), aaa(4), aaa(5), aaa(6), aaa(7), aaa(8), aaa(9), aaa(10), aaa(11), aaa(12), aaa(13), aaa(14), aaa(15), aaa(16), _
-                              aaa(17), aaa(18), aaa(19), aaa(20), aaa(21), aaa(22), aaa(23), aaa(24), aaa(25), aaa(26), aaa(27), aaa(28), aaa(29), aaa(30), aaa(31), aaa(32), _
-                              aaa(33), aaa(34), aaa(35), aaa(36), aaa(37), aaa(38), aaa(39), aaa(40))
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
         For i = 1 To 40
-            aaa(i) = Text42(i - 1).Text
+            fields(i) = Text42(i - 1).Text
         Next i
-        WriteLine(1, aaa(1), aaa(2), aaa(3), aaa(4), aaa(5), aaa(6), aaa(7), aaa(8), aaa(9), aaa(10), aaa(11), aaa(12), aaa(13), aaa(14), aaa(15), aaa(16), _
-                              aaa(17), aaa(18), aaa(19), aaa(20), aaa(21), aaa(22), aaa(23), aaa(24), aaa(25), aaa(26), aaa(27), aaa(28), aaa(29), aaa(30), aaa(31), aaa(32), _
-                              aaa(33), aaa(34), aaa(35), aaa(36), aaa(37), aaa(38), aaa(39), aaa(40))
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
         ' Only thickness slots 2-39 are refilled here. Slots 1 and 40 still hold what the previous
-        ' record left in aaa.
+        ' record left in fields.
         For i = 2 To 39
-            aaa(i) = Text43(i - 1).Text
+            fields(i) = Text43(i - 1).Text
         Next i
-        WriteLine(1, aaa(1), aaa(2), aaa(3), aaa(4), aaa(5), aaa(6), aaa(7), aaa(8), aaa(9), aaa(10), aaa(11), aaa(12), aaa(13), aaa(14), aaa(15), aaa(16), _
-                              aaa(17), aaa(18), aaa(19), aaa(20), aaa(21), aaa(22), aaa(23), aaa(24), aaa(25), aaa(26), aaa(27), aaa(28), aaa(29), aaa(30), aaa(31), aaa(32), _
-                              aaa(33), aaa(34), aaa(35), aaa(36), aaa(37), aaa(38), aaa(39), aaa(40))
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
         FileClose(1)
     End Sub
 

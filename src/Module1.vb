@@ -84,60 +84,60 @@ Module Module1
     ''' </summary>
     Sub get_data(ByRef Comment As String, ByRef L1 As Short, ByRef L2 As Short, ByRef N0 As Short, ByRef iDV As Short, ByRef iN1 As Short, ByRef iN2 As Short, ByRef iN3 As Short, ByRef WLH As Double, ByRef FY1 As Double, ByRef FY0 As Double, ByRef Xmax As Double, ByRef FX0 As Double, ByRef ALFH() As Double, ByRef NH(,) As Double, ByRef DH() As Double)
         Dim i As Short
-        Dim a(40) As String
+        Dim fields(40) As String
         For i = 1 To 40
-            Input(1, a(i))
+            Input(1, fields(i))
         Next
-        Comment = a(1)
-        L1 = Int(Val(a(3)) + 0.5)
+        Comment = fields(1)
+        L1 = Int(Val(fields(3)) + 0.5)
         ' A negative L1 is the absorption-coefficient mode, so its sign is kept.
         If L1 < -3 Or L1 > 3 Then L1 = 1
-        N0 = CShort(Val(a(4)))
+        N0 = CShort(Val(fields(4)))
         If N0 < 2 Or N0 > 40 Then N0 = 2
-        WLH = Val(a(5))
+        WLH = Val(fields(5))
         If WLH <= 0 Then WLH = 0.00000078
-        FY1 = Val(a(7))
-        FY0 = Val(a(8))
-        Xmax = Val(a(10))
+        FY1 = Val(fields(7))
+        FY0 = Val(fields(8))
+        Xmax = Val(fields(10))
         If Xmax = 0 Then Xmax = -0.000001
-        FX0 = Val(a(11))
+        FX0 = Val(fields(11))
         If FX0 = 0 Then FX0 = -0.3
-        iDV = CShort(Val(a(14)))
+        iDV = CShort(Val(fields(14)))
         If iDV < 1 Or iDV > 10 Then iDV = 4
-        L2 = Int(Val(a(15)) + 0.5)
+        L2 = Int(Val(fields(15)) + 0.5)
         If L2 <> 1 And L2 <> -1 Then L2 = -1
-        iN1 = CShort(Val(a(16)))
+        iN1 = CShort(Val(fields(16)))
         ' N0 must be clamped before this check uses it.
         If iN1 < 2 Or iN1 > N0 - 1 Then iN1 = 2
-        iN2 = CShort(Val(a(17)))
+        iN2 = CShort(Val(fields(17)))
         If iN2 < 1 Then
             iN2 = 2
         End If
         If iN2 > N0 Then iN2 = N0
-        iN3 = CShort(Val(a(18)))
+        iN3 = CShort(Val(fields(18)))
         If iN3 < 1 Or iN3 > (400 - N0) / (iN2 - iN1 + 1) + 1 Then iN3 = 1
         For i = 1 To 40
-            Input(1, a(i))
+            Input(1, fields(i))
         Next
         For i = 1 To 40
-            NH(i, 0) = Val(a(i))
+            NH(i, 0) = Val(fields(i))
         Next
         For i = 1 To 40
-            Input(1, a(i))
+            Input(1, fields(i))
         Next
         For i = 1 To 40
             ' L1<=0 (absorption coefficients) stores the third block as ALFH, otherwise as the second NH column.
             If L1 > 0 Then
-                NH(i, 1) = Val(a(i))
+                NH(i, 1) = Val(fields(i))
             Else
-                ALFH(i) = Val(a(i))
+                ALFH(i) = Val(fields(i))
             End If
         Next
         For i = 1 To 40
-            Input(1, a(i))
+            Input(1, fields(i))
         Next
         For i = 1 To 40
-            DH(i) = Val(a(i))
+            DH(i) = Val(fields(i))
         Next
     End Sub
 End Module
