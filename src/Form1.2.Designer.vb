@@ -1,6 +1,6 @@
 Partial Friend Class Form1
     Inherits System.Windows.Forms.Form
-#Region "Windows 窗体设计器生成的代码 "
+#Region "Windows フォーム デザイナで生成されたコード "
     Public WithEvents _Text41_10 As System.Windows.Forms.TextBox
     Public WithEvents _Text41_9 As System.Windows.Forms.TextBox
     Public WithEvents _Text41_8 As System.Windows.Forms.TextBox
