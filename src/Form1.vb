@@ -1,976 +1,594 @@
-Option Strict Off
-Option Explicit On
 Partial Friend Class Form1
-	Inherits System.Windows.Forms.Form
+    Inherits System.Windows.Forms.Form
+    Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
+    Friend WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
 
-    <System.Diagnostics.DebuggerStepThrough()> Private Sub InitializeComponentPart2()
-        _Text42_38.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_38.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_38.TabIndex = 132
-        Me._Text42_38.Text = "Text119"
-        Me._Text42_37.AcceptsReturn = True
-        Me._Text42_37.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_37.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_37.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_37, CType(37, Short))
-        Me._Text42_37.Location = New System.Drawing.Point(368, 648)
-        Me._Text42_37.MaxLength = 0
-        Me._Text42_37.Name = "_Text42_37"
-        Me._Text42_37.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_37.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_37.TabIndex = 131
-        Me._Text42_37.Text = "Text118"
-        Me._Text42_36.AcceptsReturn = True
-        Me._Text42_36.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_36.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_36.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_36, CType(36, Short))
-        Me._Text42_36.Location = New System.Drawing.Point(368, 632)
-        Me._Text42_36.MaxLength = 0
-        Me._Text42_36.Name = "_Text42_36"
-        Me._Text42_36.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_36.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_36.TabIndex = 130
-        Me._Text42_36.Text = "Text117"
-        Me._Text42_35.AcceptsReturn = True
-        Me._Text42_35.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_35.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_35.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_35, CType(35, Short))
-        Me._Text42_35.Location = New System.Drawing.Point(368, 616)
-        Me._Text42_35.MaxLength = 0
-        Me._Text42_35.Name = "_Text42_35"
-        Me._Text42_35.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_35.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_35.TabIndex = 129
-        Me._Text42_35.Text = "Text116"
-        Me._Text42_34.AcceptsReturn = True
-        Me._Text42_34.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_34.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_34.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_34, CType(34, Short))
-        Me._Text42_34.Location = New System.Drawing.Point(368, 600)
-        Me._Text42_34.MaxLength = 0
-        Me._Text42_34.Name = "_Text42_34"
-        Me._Text42_34.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_34.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_34.TabIndex = 128
-        Me._Text42_34.Text = "Text115"
-        Me._Text42_33.AcceptsReturn = True
-        Me._Text42_33.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_33.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_33.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_33, CType(33, Short))
-        Me._Text42_33.Location = New System.Drawing.Point(368, 584)
-        Me._Text42_33.MaxLength = 0
-        Me._Text42_33.Name = "_Text42_33"
-        Me._Text42_33.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_33.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_33.TabIndex = 127
-        Me._Text42_33.Text = "Text114"
-        Me._Text42_32.AcceptsReturn = True
-        Me._Text42_32.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_32.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_32.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_32, CType(32, Short))
-        Me._Text42_32.Location = New System.Drawing.Point(368, 568)
-        Me._Text42_32.MaxLength = 0
-        Me._Text42_32.Name = "_Text42_32"
-        Me._Text42_32.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_32.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_32.TabIndex = 126
-        Me._Text42_32.Text = "Text113"
-        Me._Text42_31.AcceptsReturn = True
-        Me._Text42_31.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_31.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_31.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_31, CType(31, Short))
-        Me._Text42_31.Location = New System.Drawing.Point(368, 552)
-        Me._Text42_31.MaxLength = 0
-        Me._Text42_31.Name = "_Text42_31"
-        Me._Text42_31.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_31.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_31.TabIndex = 125
-        Me._Text42_31.Text = "Text112"
-        Me._Text42_30.AcceptsReturn = True
-        Me._Text42_30.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_30.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_30.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_30, CType(30, Short))
-        Me._Text42_30.Location = New System.Drawing.Point(368, 536)
-        Me._Text42_30.MaxLength = 0
-        Me._Text42_30.Name = "_Text42_30"
-        Me._Text42_30.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_30.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_30.TabIndex = 124
-        Me._Text42_30.Text = "Text111"
-        Me._Text42_29.AcceptsReturn = True
-        Me._Text42_29.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_29.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_29.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_29, CType(29, Short))
-        Me._Text42_29.Location = New System.Drawing.Point(368, 520)
-        Me._Text42_29.MaxLength = 0
-        Me._Text42_29.Name = "_Text42_29"
-        Me._Text42_29.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_29.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_29.TabIndex = 123
-        Me._Text42_29.Text = "Text110"
-        Me._Text42_28.AcceptsReturn = True
-        Me._Text42_28.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_28.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_28.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_28, CType(28, Short))
-        Me._Text42_28.Location = New System.Drawing.Point(368, 504)
-        Me._Text42_28.MaxLength = 0
-        Me._Text42_28.Name = "_Text42_28"
-        Me._Text42_28.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_28.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_28.TabIndex = 122
-        Me._Text42_28.Text = "Text109"
-        Me._Text42_27.AcceptsReturn = True
-        Me._Text42_27.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_27.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_27.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_27, CType(27, Short))
-        Me._Text42_27.Location = New System.Drawing.Point(368, 488)
-        Me._Text42_27.MaxLength = 0
-        Me._Text42_27.Name = "_Text42_27"
-        Me._Text42_27.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_27.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_27.TabIndex = 121
-        Me._Text42_27.Text = "Text108"
-        Me._Text42_26.AcceptsReturn = True
-        Me._Text42_26.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_26.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_26.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_26, CType(26, Short))
-        Me._Text42_26.Location = New System.Drawing.Point(368, 472)
-        Me._Text42_26.MaxLength = 0
-        Me._Text42_26.Name = "_Text42_26"
-        Me._Text42_26.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_26.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_26.TabIndex = 120
-        Me._Text42_26.Text = "Text107"
-        Me._Text42_25.AcceptsReturn = True
-        Me._Text42_25.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_25.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_25.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_25, CType(25, Short))
-        Me._Text42_25.Location = New System.Drawing.Point(368, 456)
-        Me._Text42_25.MaxLength = 0
-        Me._Text42_25.Name = "_Text42_25"
-        Me._Text42_25.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_25.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_25.TabIndex = 119
-        Me._Text42_25.Text = "Text106"
-        Me._Text42_24.AcceptsReturn = True
-        Me._Text42_24.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_24.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_24.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_24, CType(24, Short))
-        Me._Text42_24.Location = New System.Drawing.Point(368, 440)
-        Me._Text42_24.MaxLength = 0
-        Me._Text42_24.Name = "_Text42_24"
-        Me._Text42_24.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_24.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_24.TabIndex = 118
-        Me._Text42_24.Text = "Text105"
-        Me._Text42_23.AcceptsReturn = True
-        Me._Text42_23.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_23.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_23.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_23, CType(23, Short))
-        Me._Text42_23.Location = New System.Drawing.Point(368, 424)
-        Me._Text42_23.MaxLength = 0
-        Me._Text42_23.Name = "_Text42_23"
-        Me._Text42_23.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_23.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_23.TabIndex = 117
-        Me._Text42_23.Text = "Text104"
-        Me._Text42_22.AcceptsReturn = True
-        Me._Text42_22.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_22.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_22.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_22, CType(22, Short))
-        Me._Text42_22.Location = New System.Drawing.Point(368, 408)
-        Me._Text42_22.MaxLength = 0
-        Me._Text42_22.Name = "_Text42_22"
-        Me._Text42_22.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_22.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_22.TabIndex = 116
-        Me._Text42_22.Text = "Text103"
-        Me._Text42_21.AcceptsReturn = True
-        Me._Text42_21.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_21.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_21.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_21, CType(21, Short))
-        Me._Text42_21.Location = New System.Drawing.Point(368, 392)
-        Me._Text42_21.MaxLength = 0
-        Me._Text42_21.Name = "_Text42_21"
-        Me._Text42_21.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_21.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_21.TabIndex = 115
-        Me._Text42_21.Text = "Text102"
-        Me._Text42_20.AcceptsReturn = True
-        Me._Text42_20.BackColor = System.Drawing.Color.White
-        Me._Text42_20.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_20.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_20, CType(20, Short))
-        Me._Text42_20.Location = New System.Drawing.Point(368, 376)
-        Me._Text42_20.MaxLength = 0
-        Me._Text42_20.Name = "_Text42_20"
-        Me._Text42_20.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_20.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_20.TabIndex = 114
-        Me._Text42_20.Text = "Text101"
-        Me._Text42_19.AcceptsReturn = True
-        Me._Text42_19.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_19.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_19.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_19, CType(19, Short))
-        Me._Text42_19.Location = New System.Drawing.Point(368, 360)
-        Me._Text42_19.MaxLength = 0
-        Me._Text42_19.Name = "_Text42_19"
-        Me._Text42_19.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_19.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_19.TabIndex = 113
-        Me._Text42_19.Text = "Text100"
-        Me._Text42_18.AcceptsReturn = True
-        Me._Text42_18.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_18.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_18.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_18, CType(18, Short))
-        Me._Text42_18.Location = New System.Drawing.Point(368, 344)
-        Me._Text42_18.MaxLength = 0
-        Me._Text42_18.Name = "_Text42_18"
-        Me._Text42_18.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_18.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_18.TabIndex = 112
-        Me._Text42_18.Text = "Text99"
-        Me._Text42_17.AcceptsReturn = True
-        Me._Text42_17.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_17.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_17.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_17, CType(17, Short))
-        Me._Text42_17.Location = New System.Drawing.Point(368, 328)
-        Me._Text42_17.MaxLength = 0
-        Me._Text42_17.Name = "_Text42_17"
-        Me._Text42_17.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_17.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_17.TabIndex = 111
-        Me._Text42_17.Text = "Text98"
-        Me._Text42_16.AcceptsReturn = True
-        Me._Text42_16.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_16.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_16.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_16, CType(16, Short))
-        Me._Text42_16.Location = New System.Drawing.Point(368, 312)
-        Me._Text42_16.MaxLength = 0
-        Me._Text42_16.Name = "_Text42_16"
-        Me._Text42_16.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_16.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_16.TabIndex = 110
-        Me._Text42_16.Text = "Text97"
-        Me._Text42_15.AcceptsReturn = True
-        Me._Text42_15.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_15.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_15.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_15, CType(15, Short))
-        Me._Text42_15.Location = New System.Drawing.Point(368, 296)
-        Me._Text42_15.MaxLength = 0
-        Me._Text42_15.Name = "_Text42_15"
-        Me._Text42_15.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_15.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_15.TabIndex = 109
-        Me._Text42_15.Text = "Text96"
-        Me._Text42_14.AcceptsReturn = True
-        Me._Text42_14.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_14.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_14.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_14, CType(14, Short))
-        Me._Text42_14.Location = New System.Drawing.Point(368, 280)
-        Me._Text42_14.MaxLength = 0
-        Me._Text42_14.Name = "_Text42_14"
-        Me._Text42_14.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_14.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_14.TabIndex = 108
-        Me._Text42_14.Text = "Text95"
-        Me._Text42_13.AcceptsReturn = True
-        Me._Text42_13.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_13.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_13.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_13, CType(13, Short))
-        Me._Text42_13.Location = New System.Drawing.Point(368, 264)
-        Me._Text42_13.MaxLength = 0
-        Me._Text42_13.Name = "_Text42_13"
-        Me._Text42_13.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_13.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_13.TabIndex = 107
-        Me._Text42_13.Text = "Text94"
-        Me._Text42_12.AcceptsReturn = True
-        Me._Text42_12.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_12.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_12.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_12, CType(12, Short))
-        Me._Text42_12.Location = New System.Drawing.Point(368, 248)
-        Me._Text42_12.MaxLength = 0
-        Me._Text42_12.Name = "_Text42_12"
-        Me._Text42_12.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_12.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_12.TabIndex = 106
-        Me._Text42_12.Text = "Text93"
-        Me._Text42_11.AcceptsReturn = True
-        Me._Text42_11.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_11.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_11.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_11, CType(11, Short))
-        Me._Text42_11.Location = New System.Drawing.Point(368, 232)
-        Me._Text42_11.MaxLength = 0
-        Me._Text42_11.Name = "_Text42_11"
-        Me._Text42_11.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_11.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_11.TabIndex = 105
-        Me._Text42_11.Text = "Text92"
-        Me._Text42_10.AcceptsReturn = True
-        Me._Text42_10.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_10.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_10.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_10, CType(10, Short))
-        Me._Text42_10.Location = New System.Drawing.Point(368, 216)
-        Me._Text42_10.MaxLength = 0
-        Me._Text42_10.Name = "_Text42_10"
-        Me._Text42_10.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_10.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_10.TabIndex = 104
-        Me._Text42_10.Text = "Text91"
-        Me._Text42_9.AcceptsReturn = True
-        Me._Text42_9.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_9.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_9.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_9, CType(9, Short))
-        Me._Text42_9.Location = New System.Drawing.Point(368, 200)
-        Me._Text42_9.MaxLength = 0
-        Me._Text42_9.Name = "_Text42_9"
-        Me._Text42_9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_9.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_9.TabIndex = 103
-        Me._Text42_9.Text = "Text90"
-        Me._Text42_8.AcceptsReturn = True
-        Me._Text42_8.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_8.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_8.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_8, CType(8, Short))
-        Me._Text42_8.Location = New System.Drawing.Point(368, 184)
-        Me._Text42_8.MaxLength = 0
-        Me._Text42_8.Name = "_Text42_8"
-        Me._Text42_8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_8.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_8.TabIndex = 102
-        Me._Text42_8.Text = "Text89"
-        Me._Text42_7.AcceptsReturn = True
-        Me._Text42_7.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_7.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_7.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_7, CType(7, Short))
-        Me._Text42_7.Location = New System.Drawing.Point(368, 168)
-        Me._Text42_7.MaxLength = 0
-        Me._Text42_7.Name = "_Text42_7"
-        Me._Text42_7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_7.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_7.TabIndex = 101
-        Me._Text42_7.Text = "Text88"
-        Me._Text42_6.AcceptsReturn = True
-        Me._Text42_6.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_6.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_6.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_6, CType(6, Short))
-        Me._Text42_6.Location = New System.Drawing.Point(368, 152)
-        Me._Text42_6.MaxLength = 0
-        Me._Text42_6.Name = "_Text42_6"
-        Me._Text42_6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_6.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_6.TabIndex = 100
-        Me._Text42_6.Text = "Text87"
-        Me._Text42_5.AcceptsReturn = True
-        Me._Text42_5.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_5.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_5.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_5, CType(5, Short))
-        Me._Text42_5.Location = New System.Drawing.Point(368, 136)
-        Me._Text42_5.MaxLength = 0
-        Me._Text42_5.Name = "_Text42_5"
-        Me._Text42_5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_5.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_5.TabIndex = 99
-        Me._Text42_5.Text = "Text86"
-        Me._Text42_4.AcceptsReturn = True
-        Me._Text42_4.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_4.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_4.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_4, CType(4, Short))
-        Me._Text42_4.Location = New System.Drawing.Point(368, 120)
-        Me._Text42_4.MaxLength = 0
-        Me._Text42_4.Name = "_Text42_4"
-        Me._Text42_4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_4.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_4.TabIndex = 98
-        Me._Text42_4.Text = "Text85"
-        Me._Text42_3.AcceptsReturn = True
-        Me._Text42_3.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_3.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_3.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_3, CType(3, Short))
-        Me._Text42_3.Location = New System.Drawing.Point(368, 104)
-        Me._Text42_3.MaxLength = 0
-        Me._Text42_3.Name = "_Text42_3"
-        Me._Text42_3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_3.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_3.TabIndex = 97
-        Me._Text42_3.Text = "Text84"
-        Me._Text42_2.AcceptsReturn = True
-        Me._Text42_2.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_2.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_2.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_2, CType(2, Short))
-        Me._Text42_2.Location = New System.Drawing.Point(368, 88)
-        Me._Text42_2.MaxLength = 0
-        Me._Text42_2.Name = "_Text42_2"
-        Me._Text42_2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_2.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_2.TabIndex = 96
-        Me._Text42_2.Text = "Text83"
-        Me._Text42_1.AcceptsReturn = True
-        Me._Text42_1.BackColor = System.Drawing.SystemColors.Window
-        Me._Text42_1.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_1.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_1, CType(1, Short))
-        Me._Text42_1.Location = New System.Drawing.Point(368, 72)
-        Me._Text42_1.MaxLength = 0
-        Me._Text42_1.Name = "_Text42_1"
-        Me._Text42_1.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_1.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_1.TabIndex = 95
-        Me._Text42_1.Text = "Text82"
-        Me._Text42_0.AcceptsReturn = True
-        Me._Text42_0.BackColor = System.Drawing.Color.White
-        Me._Text42_0.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text42_0.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text42.SetIndex(Me._Text42_0, CType(0, Short))
-        Me._Text42_0.Location = New System.Drawing.Point(368, 56)
-        Me._Text42_0.MaxLength = 0
-        Me._Text42_0.Name = "_Text42_0"
-        Me._Text42_0.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text42_0.Size = New System.Drawing.Size(57, 19)
-        Me._Text42_0.TabIndex = 94
-        Me._Text42_0.Text = "Text81"
-        Me._Text41_39.AcceptsReturn = True
-        Me._Text41_39.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_39.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_39.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_39, CType(39, Short))
-        Me._Text41_39.Location = New System.Drawing.Point(256, 680)
-        Me._Text41_39.MaxLength = 0
-        Me._Text41_39.Name = "_Text41_39"
-        Me._Text41_39.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_39.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_39.TabIndex = 56
-        Me._Text41_39.Text = "Text80"
-        Me._Text41_38.AcceptsReturn = True
-        Me._Text41_38.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_38.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_38.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_38, CType(38, Short))
-        Me._Text41_38.Location = New System.Drawing.Point(256, 664)
-        Me._Text41_38.MaxLength = 0
-        Me._Text41_38.Name = "_Text41_38"
-        Me._Text41_38.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_38.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_38.TabIndex = 55
-        Me._Text41_38.Text = "Text79"
-        Me._Text41_37.AcceptsReturn = True
-        Me._Text41_37.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_37.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_37.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_37, CType(37, Short))
-        Me._Text41_37.Location = New System.Drawing.Point(256, 648)
-        Me._Text41_37.MaxLength = 0
-        Me._Text41_37.Name = "_Text41_37"
-        Me._Text41_37.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_37.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_37.TabIndex = 54
-        Me._Text41_37.Text = "Text78"
-        Me._Text41_36.AcceptsReturn = True
-        Me._Text41_36.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_36.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_36.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_36, CType(36, Short))
-        Me._Text41_36.Location = New System.Drawing.Point(256, 632)
-        Me._Text41_36.MaxLength = 0
-        Me._Text41_36.Name = "_Text41_36"
-        Me._Text41_36.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_36.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_36.TabIndex = 53
-        Me._Text41_36.Text = "Text77"
-        Me._Text41_35.AcceptsReturn = True
-        Me._Text41_35.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_35.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_35.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_35, CType(35, Short))
-        Me._Text41_35.Location = New System.Drawing.Point(256, 616)
-        Me._Text41_35.MaxLength = 0
-        Me._Text41_35.Name = "_Text41_35"
-        Me._Text41_35.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_35.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_35.TabIndex = 52
-        Me._Text41_35.Text = "Text76"
-        Me._Text41_34.AcceptsReturn = True
-        Me._Text41_34.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_34.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_34.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_34, CType(34, Short))
-        Me._Text41_34.Location = New System.Drawing.Point(256, 600)
-        Me._Text41_34.MaxLength = 0
-        Me._Text41_34.Name = "_Text41_34"
-        Me._Text41_34.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_34.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_34.TabIndex = 51
-        Me._Text41_34.Text = "Text75"
-        Me._Text41_33.AcceptsReturn = True
-        Me._Text41_33.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_33.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_33.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_33, CType(33, Short))
-        Me._Text41_33.Location = New System.Drawing.Point(256, 584)
-        Me._Text41_33.MaxLength = 0
-        Me._Text41_33.Name = "_Text41_33"
-        Me._Text41_33.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_33.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_33.TabIndex = 50
-        Me._Text41_33.Text = "Text74"
-        Me._Text41_32.AcceptsReturn = True
-        Me._Text41_32.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_32.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_32.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_32, CType(32, Short))
-        Me._Text41_32.Location = New System.Drawing.Point(256, 568)
-        Me._Text41_32.MaxLength = 0
-        Me._Text41_32.Name = "_Text41_32"
-        Me._Text41_32.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_32.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_32.TabIndex = 49
-        Me._Text41_32.Text = "Text73"
-        Me._Text41_31.AcceptsReturn = True
-        Me._Text41_31.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_31.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_31.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_31, CType(31, Short))
-        Me._Text41_31.Location = New System.Drawing.Point(256, 552)
-        Me._Text41_31.MaxLength = 0
-        Me._Text41_31.Name = "_Text41_31"
-        Me._Text41_31.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_31.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_31.TabIndex = 48
-        Me._Text41_31.Text = "Text72"
-        Me._Text41_30.AcceptsReturn = True
-        Me._Text41_30.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_30.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_30.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_30, CType(30, Short))
-        Me._Text41_30.Location = New System.Drawing.Point(256, 536)
-        Me._Text41_30.MaxLength = 0
-        Me._Text41_30.Name = "_Text41_30"
-        Me._Text41_30.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_30.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_30.TabIndex = 47
-        Me._Text41_30.Text = "Text71"
-        Me._Text41_29.AcceptsReturn = True
-        Me._Text41_29.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_29.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_29.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_29, CType(29, Short))
-        Me._Text41_29.Location = New System.Drawing.Point(256, 520)
-        Me._Text41_29.MaxLength = 0
-        Me._Text41_29.Name = "_Text41_29"
-        Me._Text41_29.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_29.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_29.TabIndex = 46
-        Me._Text41_29.Text = "Text70"
-        Me._Text41_28.AcceptsReturn = True
-        Me._Text41_28.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_28.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_28.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_28, CType(28, Short))
-        Me._Text41_28.Location = New System.Drawing.Point(256, 504)
-        Me._Text41_28.MaxLength = 0
-        Me._Text41_28.Name = "_Text41_28"
-        Me._Text41_28.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_28.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_28.TabIndex = 45
-        Me._Text41_28.Text = "Text69"
-        Me._Text41_27.AcceptsReturn = True
-        Me._Text41_27.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_27.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_27.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_27, CType(27, Short))
-        Me._Text41_27.Location = New System.Drawing.Point(256, 488)
-        Me._Text41_27.MaxLength = 0
-        Me._Text41_27.Name = "_Text41_27"
-        Me._Text41_27.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_27.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_27.TabIndex = 44
-        Me._Text41_27.Text = "Text68"
-        Me._Text41_26.AcceptsReturn = True
-        Me._Text41_26.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_26.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_26.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_26, CType(26, Short))
-        Me._Text41_26.Location = New System.Drawing.Point(256, 472)
-        Me._Text41_26.MaxLength = 0
-        Me._Text41_26.Name = "_Text41_26"
-        Me._Text41_26.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_26.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_26.TabIndex = 43
-        Me._Text41_26.Text = "Text67"
-        Me._Text41_25.AcceptsReturn = True
-        Me._Text41_25.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_25.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_25.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_25, CType(25, Short))
-        Me._Text41_25.Location = New System.Drawing.Point(256, 456)
-        Me._Text41_25.MaxLength = 0
-        Me._Text41_25.Name = "_Text41_25"
-        Me._Text41_25.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_25.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_25.TabIndex = 42
-        Me._Text41_25.Text = "Text66"
-        Me._Text41_24.AcceptsReturn = True
-        Me._Text41_24.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_24.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_24.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_24, CType(24, Short))
-        Me._Text41_24.Location = New System.Drawing.Point(256, 440)
-        Me._Text41_24.MaxLength = 0
-        Me._Text41_24.Name = "_Text41_24"
-        Me._Text41_24.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_24.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_24.TabIndex = 41
-        Me._Text41_24.Text = "Text65"
-        Me._Text41_23.AcceptsReturn = True
-        Me._Text41_23.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_23.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_23.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_23, CType(23, Short))
-        Me._Text41_23.Location = New System.Drawing.Point(256, 424)
-        Me._Text41_23.MaxLength = 0
-        Me._Text41_23.Name = "_Text41_23"
-        Me._Text41_23.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_23.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_23.TabIndex = 40
-        Me._Text41_23.Text = "Text64"
-        Me._Text41_22.AcceptsReturn = True
-        Me._Text41_22.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_22.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_22.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_22, CType(22, Short))
-        Me._Text41_22.Location = New System.Drawing.Point(256, 408)
-        Me._Text41_22.MaxLength = 0
-        Me._Text41_22.Name = "_Text41_22"
-        Me._Text41_22.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_22.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_22.TabIndex = 39
-        Me._Text41_22.Text = "Text63"
-        Me._Text41_21.AcceptsReturn = True
-        Me._Text41_21.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_21.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_21.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_21, CType(21, Short))
-        Me._Text41_21.Location = New System.Drawing.Point(256, 392)
-        Me._Text41_21.MaxLength = 0
-        Me._Text41_21.Name = "_Text41_21"
-        Me._Text41_21.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_21.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_21.TabIndex = 38
-        Me._Text41_21.Text = "Text62"
-        Me._Text41_20.AcceptsReturn = True
-        Me._Text41_20.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_20.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_20.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_20, CType(20, Short))
-        Me._Text41_20.Location = New System.Drawing.Point(256, 376)
-        Me._Text41_20.MaxLength = 0
-        Me._Text41_20.Name = "_Text41_20"
-        Me._Text41_20.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_20.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_20.TabIndex = 37
-        Me._Text41_20.Text = "Text61"
-        Me.Command31.BackColor = System.Drawing.SystemColors.Control
-        Me.Command31.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command31.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command31.Location = New System.Drawing.Point(632, 504)
-        Me.Command31.Name = "Command31"
-        Me.Command31.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command31.Size = New System.Drawing.Size(73, 25)
-        Me.Command31.TabIndex = 0
-        Me.Command31.Text = "計算実行"
-        Me.Command31.UseVisualStyleBackColor = False
-        Me.Command29.BackColor = System.Drawing.SystemColors.Control
-        Me.Command29.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command29.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command29.Location = New System.Drawing.Point(160, 480)
-        Me.Command29.Name = "Command29"
-        Me.Command29.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command29.Size = New System.Drawing.Size(17, 17)
-        Me.Command29.TabIndex = 91
-        Me.Command29.UseVisualStyleBackColor = False
-        Me.Command26.BackColor = System.Drawing.SystemColors.Control
-        Me.Command26.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command26.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command26.Location = New System.Drawing.Point(160, 432)
-        Me.Command26.Name = "Command26"
-        Me.Command26.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command26.Size = New System.Drawing.Size(17, 17)
-        Me.Command26.TabIndex = 90
-        Me.Command26.UseVisualStyleBackColor = False
-        Me.Command25.BackColor = System.Drawing.SystemColors.Control
-        Me.Command25.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command25.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command25.Location = New System.Drawing.Point(160, 408)
-        Me.Command25.Name = "Command25"
-        Me.Command25.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command25.Size = New System.Drawing.Size(17, 17)
-        Me.Command25.TabIndex = 89
-        Me.Command25.UseVisualStyleBackColor = False
-        Me.Command21.BackColor = System.Drawing.SystemColors.Control
-        Me.Command21.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command21.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command21.Location = New System.Drawing.Point(160, 120)
-        Me.Command21.Name = "Command21"
-        Me.Command21.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command21.Size = New System.Drawing.Size(17, 17)
-        Me.Command21.TabIndex = 74
-        Me.Command21.UseVisualStyleBackColor = False
-        Me.Command18.BackColor = System.Drawing.SystemColors.Control
-        Me.Command18.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command18.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command18.Location = New System.Drawing.Point(672, 344)
-        Me.Command18.Name = "Command18"
-        Me.Command18.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command18.Size = New System.Drawing.Size(44, 20)
-        Me.Command18.TabIndex = 72
-        Me.Command18.Text = "Save8"
-        Me.Command18.UseVisualStyleBackColor = False
-        Me.Command17.BackColor = System.Drawing.SystemColors.Control
-        Me.Command17.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command17.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command17.Location = New System.Drawing.Point(672, 304)
-        Me.Command17.Name = "Command17"
-        Me.Command17.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command17.Size = New System.Drawing.Size(44, 20)
-        Me.Command17.TabIndex = 71
-        Me.Command17.Text = "Save7"
-        Me.Command17.UseVisualStyleBackColor = False
-        Me.Command16.BackColor = System.Drawing.SystemColors.Control
-        Me.Command16.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command16.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command16.Location = New System.Drawing.Point(672, 264)
-        Me.Command16.Name = "Command16"
-        Me.Command16.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command16.Size = New System.Drawing.Size(44, 20)
-        Me.Command16.TabIndex = 70
-        Me.Command16.Text = "Save6"
-        Me.Command16.UseVisualStyleBackColor = False
-        Me.Command15.BackColor = System.Drawing.SystemColors.Control
-        Me.Command15.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command15.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command15.Location = New System.Drawing.Point(672, 224)
-        Me.Command15.Name = "Command15"
-        Me.Command15.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command15.Size = New System.Drawing.Size(44, 20)
-        Me.Command15.TabIndex = 69
-        Me.Command15.Text = "Save5"
-        Me.Command15.UseVisualStyleBackColor = False
-        Me.Command14.BackColor = System.Drawing.SystemColors.Control
-        Me.Command14.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command14.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command14.Location = New System.Drawing.Point(672, 184)
-        Me.Command14.Name = "Command14"
-        Me.Command14.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command14.Size = New System.Drawing.Size(44, 20)
-        Me.Command14.TabIndex = 68
-        Me.Command14.Text = "Save4"
-        Me.Command14.UseVisualStyleBackColor = False
-        Me.Command13.BackColor = System.Drawing.SystemColors.Control
-        Me.Command13.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command13.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command13.Location = New System.Drawing.Point(672, 144)
-        Me.Command13.Name = "Command13"
-        Me.Command13.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command13.Size = New System.Drawing.Size(44, 20)
-        Me.Command13.TabIndex = 67
-        Me.Command13.Text = "Save3"
-        Me.Command13.UseVisualStyleBackColor = False
-        Me.Command12.BackColor = System.Drawing.SystemColors.Control
-        Me.Command12.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command12.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command12.Location = New System.Drawing.Point(672, 104)
-        Me.Command12.Name = "Command12"
-        Me.Command12.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command12.Size = New System.Drawing.Size(44, 20)
-        Me.Command12.TabIndex = 66
-        Me.Command12.Text = "Save2"
-        Me.Command12.UseVisualStyleBackColor = False
-        Me.Command11.BackColor = System.Drawing.SystemColors.Control
-        Me.Command11.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command11.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command11.Location = New System.Drawing.Point(672, 64)
-        Me.Command11.Name = "Command11"
-        Me.Command11.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command11.Size = New System.Drawing.Size(44, 20)
-        Me.Command11.TabIndex = 65
-        Me.Command11.Text = "Save1"
-        Me.Command11.UseVisualStyleBackColor = False
-        Me.Command9.BackColor = System.Drawing.SystemColors.Control
-        Me.Command9.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command9.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command9.Location = New System.Drawing.Point(608, 384)
-        Me.Command9.Name = "Command9"
-        Me.Command9.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command9.Size = New System.Drawing.Size(44, 20)
-        Me.Command9.TabIndex = 64
-        Me.Command9.Text = "Load9"
-        Me.Command9.UseVisualStyleBackColor = False
-        Me.Command8.BackColor = System.Drawing.SystemColors.Control
-        Me.Command8.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command8.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command8.Location = New System.Drawing.Point(608, 344)
-        Me.Command8.Name = "Command8"
-        Me.Command8.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command8.Size = New System.Drawing.Size(44, 20)
-        Me.Command8.TabIndex = 63
-        Me.Command8.Text = "Load8"
-        Me.Command8.UseVisualStyleBackColor = False
-        Me.Command7.BackColor = System.Drawing.SystemColors.Control
-        Me.Command7.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command7.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command7.Location = New System.Drawing.Point(608, 304)
-        Me.Command7.Name = "Command7"
-        Me.Command7.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command7.Size = New System.Drawing.Size(44, 20)
-        Me.Command7.TabIndex = 62
-        Me.Command7.Text = "Load7"
-        Me.Command7.UseVisualStyleBackColor = False
-        Me.Command6.BackColor = System.Drawing.SystemColors.Control
-        Me.Command6.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command6.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command6.Location = New System.Drawing.Point(608, 264)
-        Me.Command6.Name = "Command6"
-        Me.Command6.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command6.Size = New System.Drawing.Size(44, 20)
-        Me.Command6.TabIndex = 61
-        Me.Command6.Text = "Load6"
-        Me.Command6.UseVisualStyleBackColor = False
-        Me.Command5.BackColor = System.Drawing.SystemColors.Control
-        Me.Command5.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command5.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command5.Location = New System.Drawing.Point(608, 224)
-        Me.Command5.Name = "Command5"
-        Me.Command5.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command5.Size = New System.Drawing.Size(44, 20)
-        Me.Command5.TabIndex = 60
-        Me.Command5.Text = "Load5"
-        Me.Command5.UseVisualStyleBackColor = False
-        Me.Command4.BackColor = System.Drawing.SystemColors.Control
-        Me.Command4.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command4.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command4.Location = New System.Drawing.Point(608, 184)
-        Me.Command4.Name = "Command4"
-        Me.Command4.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command4.Size = New System.Drawing.Size(44, 20)
-        Me.Command4.TabIndex = 59
-        Me.Command4.Text = "Load4"
-        Me.Command4.UseVisualStyleBackColor = False
-        Me.Command3.BackColor = System.Drawing.SystemColors.Control
-        Me.Command3.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command3.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command3.Location = New System.Drawing.Point(608, 144)
-        Me.Command3.Name = "Command3"
-        Me.Command3.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command3.Size = New System.Drawing.Size(44, 20)
-        Me.Command3.TabIndex = 58
-        Me.Command3.Text = "Load3"
-        Me.Command3.UseVisualStyleBackColor = False
-        Me.Command2.BackColor = System.Drawing.SystemColors.Control
-        Me.Command2.Cursor = System.Windows.Forms.Cursors.Default
-        Me.Command2.ForeColor = System.Drawing.SystemColors.ControlText
-        Me.Command2.Location = New System.Drawing.Point(608, 104)
-        Me.Command2.Name = "Command2"
-        Me.Command2.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me.Command2.Size = New System.Drawing.Size(44, 20)
-        Me.Command2.TabIndex = 57
-        Me.Command2.Text = "Load2"
-        Me.Command2.UseVisualStyleBackColor = False
-        Me._Text41_19.AcceptsReturn = True
-        Me._Text41_19.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_19.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_19.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_19, CType(19, Short))
-        Me._Text41_19.Location = New System.Drawing.Point(256, 360)
-        Me._Text41_19.MaxLength = 0
-        Me._Text41_19.Name = "_Text41_19"
-        Me._Text41_19.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_19.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_19.TabIndex = 36
-        Me._Text41_19.Text = "Text60"
-        Me._Text41_18.AcceptsReturn = True
-        Me._Text41_18.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_18.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_18.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_18, CType(18, Short))
-        Me._Text41_18.Location = New System.Drawing.Point(256, 344)
-        Me._Text41_18.MaxLength = 0
-        Me._Text41_18.Name = "_Text41_18"
-        Me._Text41_18.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_18.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_18.TabIndex = 35
-        Me._Text41_18.Text = "Text59"
-        Me._Text41_17.AcceptsReturn = True
-        Me._Text41_17.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_17.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_17.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_17, CType(17, Short))
-        Me._Text41_17.Location = New System.Drawing.Point(256, 328)
-        Me._Text41_17.MaxLength = 0
-        Me._Text41_17.Name = "_Text41_17"
-        Me._Text41_17.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_17.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_17.TabIndex = 34
-        Me._Text41_17.Text = "Text58"
-        Me._Text41_16.AcceptsReturn = True
-        Me._Text41_16.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_16.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_16.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_16, CType(16, Short))
-        Me._Text41_16.Location = New System.Drawing.Point(256, 312)
-        Me._Text41_16.MaxLength = 0
-        Me._Text41_16.Name = "_Text41_16"
-        Me._Text41_16.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_16.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_16.TabIndex = 33
-        Me._Text41_16.Text = "Text57"
-        Me._Text41_15.AcceptsReturn = True
-        Me._Text41_15.BackColor = System.Drawing.SystemColors.Window
-        Me._Text41_15.Cursor = System.Windows.Forms.Cursors.IBeam
-        Me._Text41_15.ForeColor = System.Drawing.SystemColors.WindowText
-        Me.Text41.SetIndex(Me._Text41_15, CType(15, Short))
-        Me._Text41_15.Location = New System.Drawing.Point(256, 296)
-        Me._Text41_15.MaxLength = 0
-        Me._Text41_15.Name = "_Text41_15"
-        Me._Text41_15.RightToLeft = System.Windows.Forms.RightToLeft.No
-        Me._Text41_15.Size = New System.Drawing.Size(57, 19)
-        Me._Text41_15.TabIndex = 32
-        Me._Text41_15.Text = "Text56"
-        Me._Text41_14.AcceptsReturn = True
+    Private Shared Sub f_Closed(ByVal sender As Object, ByVal e As System.EventArgs)
+        Dim nextForm As Form4 = New Form4()
+        mainApplicationContext.MainForm = nextForm
+        nextForm.Show()
     End Sub
 
+    Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
+        ' With Resume Next, a missing or unreadable file does not stop the handler. hyouji_moji
+        ' then receives whatever get_data left, which is zero by default, so the defaults apply.
+        ' The error is shown once the file is closed.
+        On Error Resume Next
+        Err.Clear()
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-1.CT3"
+
+
+        ' File number 1 is shared by every load and save. It must be closed before another handler
+        ' opens it.
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
+        file_name = System.IO.Path.GetFileName(f_name)
+        ' Strips the four-character ".CT3" extension, so "COAT-1.CT3" shows as "COAT-1".
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+    End Sub
+
+    Private Sub Command11_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command11.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-1.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+
+    End Sub
+
+    Private Sub Command12_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command12.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-2.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command13_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command13.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-3.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command14_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command14.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-4.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command15_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command15.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-5.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+    End Sub
+
+    Private Sub Command16_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command16.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-6.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command17_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command17.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-7.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command18_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command18.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-8.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command19_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command19.Click
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-9.CT3"
+
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+    ''' <summary>
+    ''' a1 and a2 are OLE color integers for the background and foreground. They are applied to the
+    ''' same fixed set of fields, including only the first and last thickness boxes.
+    ''' </summary>
+    Sub color_change(ByVal a1 As Integer, ByVal a2 As Integer)
+
+        Text3.BackColor = System.Drawing.ColorTranslator.FromOle(a1)
+        Text3.ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
+        Text10.BackColor = System.Drawing.ColorTranslator.FromOle(a1)
+        Text10.ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
+        Text11.BackColor = System.Drawing.ColorTranslator.FromOle(a1)
+        Text11.ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
+        Text15.BackColor = System.Drawing.ColorTranslator.FromOle(a1)
+        Text15.ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
+        Text43(0).BackColor = System.Drawing.ColorTranslator.FromOle(a1)
+        Text43(0).ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
+        Text43(39).BackColor = System.Drawing.ColorTranslator.FromOle(a1)
+        Text43(39).ForeColor = System.Drawing.ColorTranslator.FromOle(a2)
+    End Sub
+    ''' <summary>
+    ''' Zero in any argument means "not set" and is replaced by a default. Because the arguments are
+    ''' ByRef, the defaults are also written back into the caller's variables.
+    ''' </summary>
+    Sub hyouji_moji(ByRef Comment As String, ByRef L1 As Short, ByRef L2 As Short, ByRef N0 As Short, ByRef WLH As Double, ByRef FY1 As Double, ByRef FY0 As Double, ByRef Xmax As Double, ByRef FX0 As Double, ByRef iDV As Short, ByRef iN1 As Short, ByRef iN2 As Short, ByRef iN3 As Short, ByRef ALF() As Double, ByRef NH(,) As Double, ByRef DH() As Double)
+
+        Text1.Text = Comment
+        Dim i As Short
+
+        ' The sign of L1 chooses the third column. A positive value shows NH(i, 1) as the
+        ' imaginary index, and a negative value shows ALF(i) as absorption in cm-1. Zero becomes
+        ' 1.
+        If L1 = 0 Then L1 = 1
+        Text3.Text = Str(L1)
+        If L1 > 0 Then
+            Text23.Text = " 屈折率(虚部)"
+        Else
+            Text23.Text = "吸収係数(cm-1)"
+        End If
+
+        If N0 = 0 Then N0 = 2
+        Text4.Text = Str(N0)
+        If WLH = 0 Then WLH = 0.78
+        Text5.Text = Str(WLH)
+        If FY1 = 0 Then FY1 = 1.0
+        Text7.Text = Str(FY1)
+        If FY0 = 0 Then FY0 = 0
+        Text8.Text = Str(FY0)
+        ' A negative Xmax means automatic range. A positive one is shown scaled by 1e6, so
+        ' 0.000002 displays as 2.
+        If Xmax = 0 Then Xmax = -0.000001
+        Text10.Text = Str(Xmax)
+        If Xmax < 0 Then
+            Text30.Text = "(自動) "
+        Else
+            Text30.Text = Str(System.Math.Abs(Xmax) * 1000000)
+        End If
+
+        ' A negative FX0 means automatic. The default -0.1 therefore starts in automatic mode.
+        If FX0 = 0 Then FX0 = -0.1
+        Text11.Text = Str(FX0)
+        If FX0 < 0 Then
+            Text31.Text = "(自動) "
+        Else
+            Text31.Text = Str(System.Math.Abs(FX0))
+        End If
+
+        ' iDV must lie in 1..10. Anything else, including 0, becomes 4.
+        If iDV < 1 Or iDV > 10 Then iDV = 4
+        Text14.Text = Str(iDV)
+
+        ' A positive L2 plots points, and zero or negative joins them with lines. Zero defaults to
+        ' -1.
+        If L2 = 0 Then L2 = -1
+        Text15.Text = Str(L2)
+        If L2 > 0 Then
+            Label35.Text = "点で表示"
+        Else
+            Label35.Text = "線で結ぶ"
+        End If
+        Text16.Text = Str(iN1)
+        Text17.Text = Str(iN2)
+        Text18.Text = Str(iN3)
+
+        ' The control arrays are zero-based while the data uses indices 1-40, hence i - 1.
+        For i = 1 To 40
+            Text41(i - 1).Text = Str(NH(i, 0))
+        Next i
+        For i = 1 To 40
+            If L1 < 0 Then
+                Text42(i - 1).Text = Str(ALF(i))
+            Else
+                Text42(i - 1).Text = Str(NH(i, 1))
+            End If
+        Next i
+        ' Only thickness entries 2-39 are displayed. Text43(0) and Text43(39) are never set from
+        ' the file.
+        For i = 2 To 39
+            Text43(i - 1).Text = Str(DH(i))
+        Next i
+
+
+    End Sub
+    ''' <summary>
+    ''' Writes four records: the header, real indices (Text41), imaginary index or absorption
+    ''' (Text42), and thicknesses (Text43).
+    ''' </summary>
+    Sub put_data(ByRef file As String)
+        Dim i As Short
+        Dim fields(40) As String
+
+        For i = 0 To 40
+            fields(i) = ""
+        Next i
+        ' Output mode creates or truncates the file, in its folder (Education) made if missing.
+        My.Computer.FileSystem.CreateDirectory(System.IO.Path.GetDirectoryName(file))
+        FileOpen(1, file, OpenMode.Output)
+        fields(1) = Text1.Text
+        fields(3) = Text3.Text
+        fields(4) = Text4.Text
+        fields(5) = Text5.Text
+        fields(7) = Text7.Text
+        fields(8) = Text8.Text
+        fields(10) = Text10.Text
+        fields(11) = Text11.Text
+        fields(14) = Text14.Text
+        fields(15) = Text15.Text
+        fields(16) = Text16.Text
+        fields(17) = Text17.Text
+        fields(18) = Text18.Text
+        ' Each record is one line of 40 quoted, comma-separated fields. Unused slots are written
+        ' as empty fields so every value keeps a fixed position. The header slots follow the
+        ' control numbers: 1 comment, 3 L1, 4 N0, 5 WLH, 7 FY1, 8 FY0, 10 Xmax, 11 FX0, 14 iDV, 15
+        ' L2, 16-18 iN1-iN3.
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
+
+        For i = 1 To 40
+            fields(i) = Text41(i - 1).Text
+        Next i
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
+        For i = 1 To 40
+            fields(i) = Text42(i - 1).Text
+        Next i
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
+        ' Only thickness slots 2-39 are refilled here. Slots 1 and 40 still hold what the previous
+        ' record left in fields.
+        For i = 2 To 39
+            fields(i) = Text43(i - 1).Text
+        Next i
+        WriteLine(1, fields(1), fields(2), fields(3), fields(4), fields(5), fields(6), fields(7), fields(8), fields(9), fields(10), fields(11), fields(12), fields(13), fields(14), fields(15), fields(16), _
+                              fields(17), fields(18), fields(19), fields(20), fields(21), fields(22), fields(23), fields(24), fields(25), fields(26), fields(27), fields(28), fields(29), fields(30), fields(31), fields(32), _
+                              fields(33), fields(34), fields(35), fields(36), fields(37), fields(38), fields(39), fields(40))
+        FileClose(1)
+    End Sub
+
+    Private Sub Command2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command2.Click
+        On Error Resume Next
+        Err.Clear()
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-2.CT3"
+
+
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+    End Sub
+
+    Private Sub Command21_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command21.Click
+        Dim L1 As Short
+
+        ' Val returns a Double that is converted to Short. Fractions are rounded, and values
+        ' beyond ±32767 raise an overflow.
+        L1 = Val(Text3.Text)
+        ' Negating flips between imaginary index and absorption mode. A value of 0 stays 0 and
+        ' shows the absorption label, unlike the load path, which turns 0 into 1.
+        L1 = L1 * -1
+        Text3.Text = Str(L1)
+        If L1 > 0 Then
+            Text23.Text = " 屈折率(虚部)"
+        Else
+            Text23.Text = "吸収係数(cm-1)"
+        End If
+    End Sub
+
+    Private Sub Command25_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command25.Click
+        Dim x As Double
+        x = Val(Text10.Text)
+        ' Negating toggles automatic and fixed range. A value of 0 stays 0 and is treated as
+        ' fixed, showing "0".
+        x = x * -1
+        Text10.Text = Str(x)
+        If x < 0 Then
+            Text30.Text = "(自動) "
+        Else
+            Text30.Text = Str(System.Math.Abs(x) * 1000000)
+        End If
+    End Sub
+
+    Private Sub Command26_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command26.Click
+        Dim x As Double
+        x = Val(Text11.Text)
+        ' Same toggle as Xmax but unscaled. The fixed value is shown as its absolute value.
+        x = x * -1
+        Text11.Text = Str(x)
+        If x < 0 Then
+            Text31.Text = "(自動) "
+        Else
+            Text31.Text = Str(System.Math.Abs(x))
+        End If
+    End Sub
+
+    Private Sub Text30_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text30.TextChanged
+        ' While the depth is fixed, the μm shown in Text30 are what put_data saves, in metres, as
+        ' Text10. What hyouji_moji and Command25 show there gives Text10's own value back.
+        If Val(Text10.Text) >= 0 Then Text10.Text = Str(Val(Text30.Text) / 1000000)
+    End Sub
+
+    Private Sub Text31_TextChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Text31.TextChanged
+        ' Same for X=D, unscaled.
+        If Val(Text11.Text) >= 0 Then Text11.Text = Str(Val(Text31.Text))
+    End Sub
+    Private Sub Command29_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command29.Click
+        Dim L2 As Short
+        ' Toggles points and lines. A value of 0 stays 0 and is treated as lines.
+        L2 = Val(Text15.Text)
+        L2 = L2 * -1
+        Text15.Text = Str(L2)
+        If L2 > 0 Then
+            Label35.Text = "点で表示"
+        Else
+            Label35.Text = "線で結ぶ"
+        End If
+    End Sub
+    Private Sub Command3_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command3.Click
+        On Error Resume Next
+        Err.Clear()
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-3.CT3"
+
+
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+    End Sub
+
+    Private Sub Command31_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command31.Click
+        Dim f_name As String
+        ' endflag is True for the whole save. It drops back to False only if put_data returns
+        ' normally.
+        endflag = True
+        ' Val yields 0 for blank or non-numeric text, so an empty Text4 counts as "not 2". When
+        ' that holds and iN2 is not below N0, iN2 is pulled down to N0 - 1; for example, N0 = 5
+        ' and iN2 = 7 gives 4.
+        If Val(Text4.Text) <> 2 And (Val(Text17.Text) >= Val(Text4.Text)) Then Text17.Text = Str(Val(Text4.Text) - 1)
+        ' Leaving here skips saving and the switch to Form2, and endflag stays True.
+        If Val(Text16.Text) > Val(Text17.Text) Then
+            Exit Sub
+        End If
+        If Val(Text18.Text) > 100 Then Text18.Text = "100"
+        If Val(Text16.Text) <= 1 Then Text16.Text = "2"
+        ' With N0 equal to 2, iN3 is limited to 1. Otherwise the cap above allows up to 100.
+        If Val(Text4.Text) = 2 And Val(Text18.Text) > 1 Then Text18.Text = "1"
+
+
+        ' COAT-0 is the working set written on every run. The numbered slots COAT-1 to COAT-9 are
+        ' only written by their own save buttons.
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3"
+
+        put_data(f_name)
+        endflag = False
+        Me.Hide()
+
+        Form2.Visible = True
+    End Sub
+    Private Sub Command4_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command4.Click
+        On Error Resume Next
+        Err.Clear()
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-4.CT3"
+
+
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+    End Sub
+    Private Sub Command5_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command5.Click
+        On Error Resume Next
+        Err.Clear()
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+
+        Dim f_name, file_name As String
+
+        f_name = My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-5.CT3"
+
+
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        If Err.Number <> 0 Then
+            Dim E0 As String
+            E0 = "エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description
+            MsgBox(E0, , "エラー")
+        End If
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+
+    End Sub
+
+    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-0.CT3", True)
+        color_change(System.Drawing.ColorTranslator.ToOle(Me.BackColor), System.Drawing.ColorTranslator.ToOle(Me.BackColor))
+    End Sub
+
+    ''' <summary>
+    ''' Shows a .CT3 file in the form as the Load buttons do, and its name in Label100.
+    ''' </summary>
+    Private Sub load_file(ByVal f_name As String, Optional ByVal quiet As Boolean = False)
+        ' A missing or unreadable file leaves get_data's zeros, so hyouji_moji shows the defaults.
+        ' The error is then shown as the Load1 to Load5 buttons show it, unless quiet (the start).
+        On Error Resume Next
+        Dim Comment As String
+        Comment = ""
+        Dim NH(40, 1), ALF(40), DH(40) As Double
+        Dim WLH, FY1, FY0, Xmax, FX0 As Double
+        Dim iN0, L1, L2 As Short
+        Dim iN1, iN2, iN3, iDV As Short
+        Dim file_name As String
+
+        FileOpen(1, f_name, OpenMode.Input)
+        get_data(Comment, L1, L2, iN0, iDV, iN1, iN2, iN3, WLH, FY1, FY0, Xmax, FX0, ALF, NH, DH)
+        hyouji_moji(Comment, L1, L2, iN0, WLH, FY1, FY0, Xmax, FX0, iDV, iN1, iN2, iN3, ALF, NH, DH)
+        FileClose(1)
+        If Err.Number <> 0 And Not quiet Then MsgBox("エラー番号 " & Str(Err.Number) & Err.Source & " でエラーが発生しました。 " & vbCr & Err.Description, , "エラー")
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub Command6_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command6.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-6.CT3")
+    End Sub
+
+    Private Sub Command7_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command7.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-7.CT3")
+    End Sub
+
+    Private Sub Command8_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command8.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-8.CT3")
+    End Sub
+
+    Private Sub Command9_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command9.Click
+        load_file(My.Computer.FileSystem.SpecialDirectories.MyDocuments & "\Education\COAT-9.CT3")
+    End Sub
+
+    Private Sub CoatRead_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatRead.Click
+        OpenFileDialog1.Filter = "COAT ファイル (*.CT3)|*.CT3"
+        If OpenFileDialog1.ShowDialog() = DialogResult.OK Then load_file(OpenFileDialog1.FileName)
+    End Sub
+
+    Private Sub CoatWrite_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatWrite.Click
+        Dim f_name, file_name As String
+
+        SaveFileDialog1.Filter = "COAT ファイル (*.CT3)|*.CT3"
+        If SaveFileDialog1.ShowDialog() <> DialogResult.OK Then Exit Sub
+        f_name = SaveFileDialog1.FileName
+        put_data(f_name)
+        file_name = System.IO.Path.GetFileName(f_name)
+        Me.Label100.Text = Microsoft.VisualBasic.Left(file_name, Len(file_name) - 4)
+    End Sub
+
+    Private Sub CoatEnd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatEnd.Click
+        Me.Close()
+    End Sub
+
+    Private Sub CoatWay_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatWay.Click
+        MsgBox("構 造・環 境 : 層数、波長、各層の屈折率(実部)と屈折率(虚部)または吸収係数、繰返部分を入力します。" & vbCrLf & _
+               "層 厚[μｍ] : 2 から 層数-1 までの層の厚さを入力します。" & vbCrLf & _
+               "グラフ表示の定数 : 縦軸の最大値・最小値、断面の深さ、X=D 時の値、点の密度、点か線かを設定します。" & vbCrLf & _
+               "Load1～Load9 で COAT-1～COAT-9 を読み込み、Save1～Save9 で保存します。" & vbCrLf & _
+               "計算実行 で反射率・透過率と、深さに対する光の強さのグラフを表示します。", , "使用法")
+    End Sub
+
+    Private Sub CoatVer_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles CoatVer.Click
+        MsgBox(Me.Text & "  Version " & My.Application.Info.Version.ToString(), , "バージョン情報")
+    End Sub
 End Class
